@@ -6,7 +6,7 @@ Public Class ReactorTheme
     Inherits ContainerControl
 
     Private Const TitleHeight As Integer = 40
-    Private dragOffset As Point
+    Private dragStart As Point
     Private dragging As Boolean = False
 
     Public Sub New()
@@ -36,14 +36,14 @@ Public Class ReactorTheme
         MyBase.OnMouseDown(e)
         If e.Button = MouseButtons.Left AndAlso e.Y < TitleHeight AndAlso FindForm() IsNot Nothing Then
             dragging = True
-            dragOffset = New Point(MousePosition.X - FindForm().Left, MousePosition.Y - FindForm().Top)
+            dragStart = e.Location
         End If
     End Sub
 
     Protected Overrides Sub OnMouseMove(e As MouseEventArgs)
         MyBase.OnMouseMove(e)
         If dragging Then
-            FindForm().Location = New Point(MousePosition.X - dragOffset.X, MousePosition.Y - dragOffset.Y)
+            FindForm().Location = New Point(FindForm().Left + e.X - dragStart.X, FindForm().Top + e.Y - dragStart.Y)
         End If
     End Sub
 

@@ -40,6 +40,8 @@ Public Module FormDriver
     End Sub
 
     Public Sub ClickOn(target As Control)
+        ' A click soon after the last one would be taken as a double click.
+        Pump(500)
         Dim centre = target.PointToScreen(New Drawing.Point(target.Width \ 2, target.Height \ 2))
         Xdotool("mousemove " & centre.X & " " & centre.Y & " click 1")
     End Sub
