@@ -27,14 +27,9 @@ Public Class ReactorTheme
         End Using
     End Sub
 
-    Protected Overrides Sub OnTextChanged(e As EventArgs)
-        MyBase.OnTextChanged(e)
-        Invalidate()
-    End Sub
-
     Protected Overrides Sub OnMouseDown(e As MouseEventArgs)
         MyBase.OnMouseDown(e)
-        If e.Button = MouseButtons.Left AndAlso e.Y < TitleHeight AndAlso FindForm() IsNot Nothing Then
+        If e.Button = MouseButtons.Left AndAlso e.Y < TitleHeight Then
             dragging = True
             dragStart = e.Location
         End If
