@@ -92,7 +92,7 @@ Public Class ReactorTabControl
     End Sub
 
     Protected Overrides Sub OnPaint(e As PaintEventArgs)
-        e.Graphics.Clear(If(Parent Is Nothing, Color.FromArgb(38, 38, 38), Parent.BackColor))
+        e.Graphics.Clear(Parent.BackColor)
         Using border As New Pen(TabBorderColor)
             e.Graphics.DrawRectangle(border, DisplayRectangle.X - 1, DisplayRectangle.Y - 1, DisplayRectangle.Width + 1, DisplayRectangle.Height + 1)
             For index As Integer = 0 To TabCount - 1

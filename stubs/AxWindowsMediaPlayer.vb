@@ -8,7 +8,6 @@ Namespace AxWMPLib
         Implements System.ComponentModel.ISupportInitialize
 
         Private currentUrl As String = ""
-        Private playing As Boolean = False
 
         ''' <summary>The real control's saved COM state; Nothing here, and unused.</summary>
         Public Property OcxState As AxHost.State
@@ -23,13 +22,12 @@ Namespace AxWMPLib
             End Get
             Set(value As String)
                 currentUrl = value
-                playing = IO.File.Exists(IO.Path.Combine(Environment.CurrentDirectory, value))
-                Console.WriteLine(Name & If(playing, ": play ", ": not found ") & value)
+                Dim found As Boolean = IO.File.Exists(IO.Path.Combine(Environment.CurrentDirectory, value))
+                Console.WriteLine(Name & If(found, ": play ", ": not found ") & value)
             End Set
         End Property
 
         Friend Sub StopPlay()
-            playing = False
             Console.WriteLine(Name & ": stop")
         End Sub
 
