@@ -15,6 +15,7 @@ Public Class Form1
     Private Const MouseEVENT_RIGHTDOWN = &H8
     Private Const MouseEVENT_RIGHTUP = &H10
     Private cpuInfo As String
+    Private f7WasDown As Boolean
 
     Public Declare Sub mouse_event Lib "user32" (ByVal dwFlags As Long, ByVal dx As Long, ByVal dy As Long, ByVal cButtons As Long, ByVal dwExtraInfo As Long)
     Public Declare Function GetAsyncKeyState Lib "user32.dll" (ByVal vKey As Integer) As UShort
@@ -99,14 +100,16 @@ Public Class Form1
 
     Private Sub gizle_Tick(sender As Object, e As EventArgs) Handles gizle.Tick
         ' The timer polls the key rather than handling a key event, so F7 works while the form is
-        ' hidden. A key held across several ticks toggles visibility on each tick.
-        If (GetAsyncKeyState(Keys.F7) <> 0) Then
+        ' hidden. Only the tick that first sees the key down toggles visibility.
+        Dim f7Down As Boolean = (GetAsyncKeyState(Keys.F7) And &H8000) <> 0
+        If f7Down AndAlso Not f7WasDown Then
             If Me.Visible Then
                 Me.Visible = False
             Else
                 Me.Visible = True
             End If
         End If
+        f7WasDown = f7Down
     End Sub
 
     Private Sub temel_Tick(sender As Object, e As EventArgs) Handles temel.Tick

@@ -15,7 +15,8 @@ Public Class HotkeyTests
 
     <Fact>
     Public Sub F7TogglesVisibilityOnlyWhileHideIsTicked()
-        Assert.True(VisibilityChangesWhileF7Held(True) >= 1)
+        ' Half a second spans several ticks; the held key still toggles only once.
+        Assert.Equal(1, VisibilityChangesWhileF7Held(True))
         Assert.Equal(0, VisibilityChangesWhileF7Held(False))
     End Sub
 
