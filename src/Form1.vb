@@ -136,7 +136,7 @@ Public Class Form1
 
     End Sub
 
-    Private Sub Timer1_Tick(sender As Object, e As EventArgs) Handles atom.Tick
+    Private Sub atom_Tick(sender As Object, e As EventArgs) Handles atom.Tick
 
         ' Runs every 1000 ms and redraws the solved icons from saved settings. Only the exact text
         ' "hacked" counts as solved.
