@@ -184,7 +184,6 @@ Public Class Form1
         Dim root As String = "32647dc830ac4d290b9bfd71ebecaaba"
 
         Dim hashed As String = MDhash(ReactorTextBox1.Text)
-        Dim input_user = ReactorTextBox1.Text
         ' InStr returns 0 when the stored hash is absent, which If reads as False. Both strings
         ' are 32 characters, so a nonzero position means the whole hash matched.
         Dim result = InStr(hashed, root)
@@ -223,7 +222,6 @@ Public Class Form1
     Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
         Dim userflag As String = "68a6146a0fbc6465a195d028a3a1c0f6"
         Dim hashed As String = MDhash(ReactorTextBox2.Text)
-        Dim input_user = ReactorTextBox2.Text
         Dim result_user = InStr(hashed, userflag)
         If ReactorTextBox2.Text.Length >= 3 Then
             If result_user Then
