@@ -6,7 +6,7 @@ Imports System.Runtime.InteropServices
 
 Public Class Form1
 
-    Dim a As Integer = 0
+    Dim soundPlayed As Integer = 0
     Dim b As Integer = 0
     Dim c As Integer = 0
     Dim d As Integer
@@ -267,13 +267,13 @@ Public Class Form1
     Private Sub PictureBox2_Click(sender As Object, e As EventArgs) Handles PictureBox2.Click
         ' Clicks alternate: the first plays the sound, the next opens the link, then the cycle
         ' repeats.
-        If a = 1 Then
+        If soundPlayed = 1 Then
             Process.Start("https://www.youtube.com/watch?v=seXu5Q9v9Ys&t=79s")
-            a = 0
+            soundPlayed = 0
         Else
 
             AxWindowsMediaPlayer1.URL = "songs/Quareto-TheHack .wav"
-            a = 1
+            soundPlayed = 1
         End If
     End Sub
 End Class
